@@ -3,7 +3,7 @@ Public Class HbCtrlDegradTests
     Private Shared ReadOnly Debut As Color = Color.Red
     Private Shared ReadOnly Fin As Color = Color.Blue
 
-    Private Shared Sub Proche(ByVal attendu As Color, ByVal lu As Color)
+    Friend Shared Sub Proche(ByVal attendu As Color, ByVal lu As Color)
         Assert.True(Math.Abs(CInt(attendu.R) - lu.R) < 30 AndAlso Math.Abs(CInt(attendu.G) - lu.G) < 30 AndAlso
                     Math.Abs(CInt(attendu.B) - lu.B) < 30 AndAlso lu.A = 255, $"attendu {attendu}, lu {lu}")
     End Sub
