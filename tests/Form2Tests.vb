@@ -1,6 +1,6 @@
 Public Class Form2Tests
 
-    Friend Shared Sub Cliquer(ByVal ctrl As Control)
+    Private Shared Sub Cliquer(ByVal ctrl As Control)
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).
             Invoke(ctrl, {EventArgs.Empty})
     End Sub
