@@ -116,6 +116,8 @@ Public Class HbCtrlDegrad
         ' Only Rect is painted; when it is smaller than the control, the rest of the new bitmap
         ' stays transparent.
         g.FillRectangle(Degrad, Rect)
+        Degrad.Dispose()
+        g.Dispose()
 
         'Dessiner le degradé sur le controle
         ctrl.BackgroundImage = img
