@@ -27,7 +27,7 @@ Public Class HbCtrlDegrad
     ''' <param name="startcolor">la couleur de debut</param>
     ''' <param name="endcolor">la couleur de fin</param>
     ''' <param name="type">le type de dégradé</param>
-    Friend shared Sub Degrade(ByRef ctrl As Control, _
+    Friend Shared Sub Degrade(ByRef ctrl As Control, _
                          ByVal startcolor As Color, _
                          ByVal endcolor As Color, _
                          ByVal type As TypeDegrad)
@@ -43,7 +43,7 @@ Public Class HbCtrlDegrad
     ''' <param name="startcolor">la couleur de debut</param>
     ''' <param name="endcolor">la couleur de fin</param>
     ''' <param name="angle">l'angle du dégradé</param>
-    Friend shared Sub Degrade(ByRef ctrl As Control, _
+    Friend Shared Sub Degrade(ByRef ctrl As Control, _
                              ByVal startcolor As Color, _
                              ByVal endcolor As Color, _
                              ByVal angle As Single)
@@ -63,7 +63,7 @@ Public Class HbCtrlDegrad
     ''' <param name="angle">l'angle du dégradé</param>
     ''' <param name="width">[optional] la longueur du dégradé</param>
     ''' <param name="height">[optional] la hauteur du dégradé</param>
-    Friend shared Sub Degrade(ByRef ctrl As Control, _
+    Friend Shared Sub Degrade(ByRef ctrl As Control, _
                          ByVal startcolor As Color, _
                          ByVal endcolor As Color, _
                          ByVal type As TypeDegrad, _
@@ -108,7 +108,7 @@ Public Class HbCtrlDegrad
                                    LinearGradientMode.BackwardDiagonal)
             ' The angle is in degrees, clockwise from the x-axis; True scales it to the
             ' rectangle's proportions.
-            Case else
+            Case Else
                 Degrad = New LinearGradientBrush(Rect, startcolor, endcolor, _
                                    angle, True)
         End Select
